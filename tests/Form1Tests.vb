@@ -30,13 +30,14 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub AddSkipsAnEmptyBoxAndListShowsTheBirdsInOrder()
+    Public Sub AddSkipsAnEmptyBoxAndListShowsTheBirdsInOrderWithoutTheirId()
         Add("Robin")
         Add("")
         Add("Wren")
         Assert.Equal("", Find(main, "txtBirdName").Text)
         Click(main, "btnList")
         Dim grid As DataGridView = Find(Application.OpenForms.OfType(Of Form2)().Single(), "dataGridView1")
+        Assert.False(grid.Columns(0).Visible)
         Assert.Equal({"Robin", "Wren"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("BirdName").Value))
     End Sub
 
